@@ -110,6 +110,13 @@ Module Crear_Excel
 
     End Sub
 
+    ''' <summary>
+    ''' Opens the user manual, Resources\User_Manual.pdf beside the executable, in the browser.
+    ''' </summary>
+    Public Sub Open_PDF()
+        Process.Start("Chrome", """" & Path.Combine(Path.GetDirectoryName(System.Windows.Forms.Application.ExecutablePath), "Resources", "User_Manual.pdf") & """")
+    End Sub
+
     Private Sub ReleaseObject(ByVal obj As Object)
         Try
             Marshal.ReleaseComObject(obj)                                                    'Liberamos el proceso que le pasemos en obj

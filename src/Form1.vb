@@ -16,8 +16,9 @@ Public Class Form1
 
 
             Dim aviso As New ToolTip()
-            ' Project_name is set on every Calculate, before the brace is computed.
+            ' Project_name and Responsable are set on every Calculate, before the brace is computed.
             Project_name = TB_Project_name.Text
+            Responsable = TB_Responsable.Text
             With RieB
                 .Id = T_ID.Text
                 .H = T_Altura.Text
