@@ -6,13 +6,11 @@ Imports System.Text
 Imports ClosedXML.Excel
 
 Public Enum XlFixedFormatType
-    xlTypePDF = 0
-    xlTypeXPS = 1
+    xlTypePDF
 End Enum
 
 Public Enum XlFixedFormatQuality
-    xlQualityStandard = 0
-    xlQualityMinimum = 1
+    xlQualityStandard
 End Enum
 
 Public Class Application
@@ -82,13 +80,11 @@ Public Class Worksheet
     ''' <summary>
     ''' Writes one line for each row of the print area (of the used range when IgnorePrintAreas is
     ''' True, or no print area is set) that holds something: its cells' shown values in column order.
-    ''' Only PDF is written.
     ''' </summary>
     Public Sub ExportAsFixedFormat(Type As XlFixedFormatType, Optional Filename As Object = Nothing,
                                    Optional Quality As Object = Nothing, Optional IncludeDocProperties As Object = Nothing,
                                    Optional IgnorePrintAreas As Object = Nothing, Optional From As Object = Nothing,
                                    Optional [To] As Object = Nothing, Optional OpenAfterPublish As Object = Nothing)
-        If Type <> XlFixedFormatType.xlTypePDF Then Throw New NotSupportedException("Only xlTypePDF is written.")
         Dim area As IXLRange = sheet.RangeUsed()
         If Not CBool(If(IgnorePrintAreas, False)) AndAlso sheet.PageSetup.PrintAreas.Any() Then
             area = sheet.PageSetup.PrintAreas.First()

@@ -8,36 +8,36 @@ Imports System.Drawing
 Imports System.Windows.Forms
 
 Public Enum SeriesChartType
-    Spline = 4
+    Spline
 End Enum
 
 Public Enum LineAnchorCapStyle
-    Square = 3
+    Square
 End Enum
 
 Public Enum ChartValueType
-    [Double] = 1
+    [Double]
 End Enum
 
 Public Enum AntiAliasingStyles
-    All = 3
+    All
 End Enum
 
 Public Enum MarkerStyle
-    Cross = 6
+    Cross
 End Enum
 
 Public Enum AxisArrowStyle
-    Triangle = 1
+    Triangle
 End Enum
 
 Public Enum IntervalAutoMode
-    FixedCount = 0
+    FixedCount
 End Enum
 
 Public Enum ChartElementType
-    [Nothing] = 0
-    DataPoint = 16
+    [Nothing]
+    DataPoint
 End Enum
 
 Public Class Chart
