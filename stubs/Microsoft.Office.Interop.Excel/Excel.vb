@@ -101,6 +101,7 @@ Public Class Worksheet
     ''' A one-page A4 PDF that prints the lines in Helvetica, 10 pt.
     ''' </summary>
     Private Shared Function PlainPdf(lines As List(Of String)) As Byte()
+        Dim ansi = Encoding.GetEncoding(1252)
         Dim text As New StringBuilder("BT /F1 10 Tf 14 TL 50 800 Td")
         For Each line In lines
             text.Append(" (" & line.Replace("\", "\\").Replace("(", "\(").Replace(")", "\)") & ") '")
@@ -110,20 +111,20 @@ Public Class Worksheet
                        "<< /Type /Pages /Kids [3 0 R] /Count 1 >>",
                        "<< /Type /Page /Parent 2 0 R /MediaBox [0 0 595 842] /Resources << /Font << /F1 4 0 R >> >> /Contents 5 0 R >>",
                        "<< /Type /Font /Subtype /Type1 /BaseFont /Helvetica /Encoding /WinAnsiEncoding >>",
-                       "<< /Length " & Encoding.GetEncoding(1252).GetByteCount(text.ToString()) & " >>" & vbLf & "stream" & vbLf & text.ToString() & vbLf & "endstream"}
+                       "<< /Length " & ansi.GetByteCount(text.ToString()) & " >>" & vbLf & "stream" & vbLf & text.ToString() & vbLf & "endstream"}
         Dim pdf As New StringBuilder("%PDF-1.4" & vbLf)
         Dim offsets As New List(Of Integer)
         For i = 0 To objects.Length - 1
-            offsets.Add(Encoding.GetEncoding(1252).GetByteCount(pdf.ToString()))
+            offsets.Add(ansi.GetByteCount(pdf.ToString()))
             pdf.Append((i + 1) & " 0 obj" & vbLf & objects(i) & vbLf & "endobj" & vbLf)
         Next
-        Dim xref = Encoding.GetEncoding(1252).GetByteCount(pdf.ToString())
+        Dim xref = ansi.GetByteCount(pdf.ToString())
         pdf.Append("xref" & vbLf & "0 " & (objects.Length + 1) & vbLf & "0000000000 65535 f " & vbLf)
         For Each offset In offsets
             pdf.Append(offset.ToString("0000000000") & " 00000 n " & vbLf)
         Next
         pdf.Append("trailer" & vbLf & "<< /Size " & (objects.Length + 1) & " /Root 1 0 R >>" & vbLf & "startxref" & vbLf & xref & vbLf & "%%EOF" & vbLf)
-        Return Encoding.GetEncoding(1252).GetBytes(pdf.ToString())
+        Return ansi.GetBytes(pdf.ToString())
     End Function
 End Class
 
