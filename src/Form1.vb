@@ -1,21 +1,26 @@
 Public Class Form1
 
+    ''' <summary>
+    ''' The checks' tooltips, one for the form, so a failure's text goes when the check passes.
+    ''' </summary>
+    Private aviso As New ToolTip()
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The graph window is closed before each recalculation; the Graphics button opens it again
         ' from the new results.
         Form3.Close()
-        ' Only emptiness is checked here; αc and KBp-T may be left blank because they fall back to
-        ' 0 below.
-        If T_ID.Text = "" Or T_Altura.Text = "" Or T_Longitud.Text = "" Or T_Elasticidad.Text = "" Or
-            T_Lb.Text = "" Or Cb_Def_unit.Text = "" Or T_Delta_1.Text = "" Or T_Delta_2.Text = "" Or
-            T_Ae_1.Text = "" Or T_Ae_2.Text = "" Or T_Aep.Text = "" Or T_Fysc.Text = "" Then
+        ' The ID must be typed and every other input must be a number; αc may be left blank because
+        ' it falls back to 0 below.
+        If T_ID.Text = "" Or Not IsNumeric(T_Altura.Text) Or Not IsNumeric(T_Longitud.Text) Or Not IsNumeric(T_Elasticidad.Text) Or
+            Not IsNumeric(T_Lb.Text) Or Not IsNumeric(Cb_Def_unit.Text) Or Not IsNumeric(T_Delta_1.Text) Or Not IsNumeric(T_Delta_2.Text) Or
+            Not IsNumeric(T_Ae_1.Text) Or Not IsNumeric(T_Ae_2.Text) Or Not IsNumeric(T_Aep.Text) Or Not IsNumeric(T_Fysc.Text) Or
+            (T_alpha_c.Text <> "" And Not IsNumeric(T_alpha_c.Text)) Then
             MsgBox("Por favor digite los datos correctamente", MsgBoxStyle.Information, "Efe prima ce")
         Else
             Dim RieB As New Riostra_BRB
             Dim found_riostra As Integer
 
 
-            Dim aviso As New ToolTip()
             ' Project_name and Responsable are set on every Calculate, before the brace is computed.
             Project_name = TB_Project_name.Text
             Responsable = TB_Responsable.Text
@@ -39,9 +44,9 @@ Public Class Form1
                 Else
                     .alpha_c = T_alpha_c.Text
                 End If
-                ' T_KBp_T serves as input here and as output at 1817, so a second Calculate reads
-                ' back the last computed Kp_T/1000 as T_Kf_max.
-                If T_KBp_T.Text = "" Then
+                ' T_KBp_T is disabled and shows the computed Kp_T/1000 below, so its text is read
+                ' as T_Kf_max only while the box takes input.
+                If T_KBp_T.Text = "" Or Not T_KBp_T.Enabled Then
                     .T_Kf_max = 0.0
                 Else
                     .T_Kf_max = T_KBp_T.Text
@@ -116,7 +121,7 @@ Public Class Form1
         End If
     End Sub
     Private Sub CB_Riostras_ID_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Riostras_ID.SelectedIndexChanged
-        Dim Aviso As New ToolTip()
+        aviso.RemoveAll()
         If Lista_riostras.Count <> 0 Then
             ' The combo text must match an Id in Lista_riostras; otherwise ind is -1 and Item(-1)
             ' throws.
@@ -127,9 +132,8 @@ Public Class Form1
                 T_Longitud.Text = FormatNumber(.L, 0)
                 T_Elasticidad.Text = FormatNumber(.E, 0)
                 T_Lb.Text = FormatNumber(.LB, 0)
-                ' Strain is written back with 4 decimals while the list items carry 5, so the text
-                ' may match no item exactly.
-                Cb_Def_unit.Text = FormatNumber(.Def_unit, 4)
+                ' Strain is written back with the 5 decimals that the list items carry.
+                Cb_Def_unit.Text = FormatNumber(.Def_unit, 5)
                 T_Delta_1.Text = FormatNumber(.Gamma1, 2)
                 T_Delta_2.Text = FormatNumber(.Gamma2, 2)
                 T_Ae_1.Text = FormatNumber(.Area_Z1, 0)
@@ -173,7 +177,7 @@ Public Class Form1
                 Beta_omega.Text = FormatNumber(.Beta_omega, 3)
                 Cb_Def_unit.Items(0) = .def_fluencia
             End With
-            Call Chequeo_BRB(Lista_riostras.Item(ind), Aviso)
+            Call Chequeo_BRB(Lista_riostras.Item(ind), aviso)
         End If
     End Sub
     ''' <summary>
@@ -352,7 +356,7 @@ Public Class Form1
             .SetToolTip(Label14, tooltip_el.Item(34))
             .SetToolTip(Label13, tooltip_el.Item(18))
             .SetToolTip(Label29, tooltip_el.Item(16))
-            .SetToolTip(T_gamma_C, tooltip_el.Item(32))
+            .SetToolTip(T_gamma_C, tooltip_el.Item(31))
             .SetToolTip(Label30, tooltip_el.Item(23))
             .SetToolTip(Label31, tooltip_el.Item(1))
             .SetToolTip(Label32, tooltip_el.Item(0))
@@ -376,10 +380,10 @@ Public Class Form1
         Call Guardar_Riostras()
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        ' Graphics and report are enabled after opening even if the file held no braces.
+        ' Graphics and report are enabled only while braces are loaded.
         Call cargar_Riostras()
-        CB_Graphics.Enabled = True
-        CB_PDF.Enabled = True
+        CB_Graphics.Enabled = Lista_riostras.Count <> 0
+        CB_PDF.Enabled = Lista_riostras.Count <> 0
     End Sub
     Private Sub cb_exit_Click(sender As Object, e As EventArgs)
         Form2.Close()
@@ -394,12 +398,15 @@ Public Class Form1
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles CB_PDF.Click
         Dim found_list As Integer
-        ' With an empty list found_list stays 0, and an Id not in the list gives -1; either value
-        ' is passed on to Recurso_Excel.
+        ' The report is of the brace chosen in Brace ID; with none chosen, found_list is -1.
         If Lista_riostras.Count <> 0 Then
             found_list = Lista_riostras.FindIndex(Function(x2) (x2.Id = CB_Riostras_ID.Text))
         End If
-        Recurso_Excel(found_list)
+        If found_list < 0 Then
+            MsgBox("Por favor seleccione una riostra en Brace ID", MsgBoxStyle.Information, "Efe prima ce")
+        Else
+            Recurso_Excel(found_list)
+        End If
 
 
     End Sub

@@ -22,7 +22,7 @@ Module Guardar_Cargar
         With Guardar
             .Title = "Guardar archivo brb"
             .Filter = "Guardar Archivo |*.brb"
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
         End With
 
         Ruta_archivo = Guardar.FileName
@@ -52,13 +52,11 @@ Module Guardar_Cargar
 
             fichero.Close()
         Catch ex As Exception
-
+            MsgBox("No se pudo guardar el archivo: " & ex.Message, MsgBoxStyle.Critical, "Efe prima ce")
         End Try
 
     End Sub
     Sub cargar_Riostras()
-        Lista_riostras.Clear()
-        Form1.CB_Riostras_ID.Items.Clear()
         Dim abrir As New OpenFileDialog
         Dim texto As String
         Dim datos As New ArrayList
@@ -66,8 +64,12 @@ Module Guardar_Cargar
         With abrir
             .Filter = "Cargar proyecto |*.brb"
             .Title = "Abrir Archivo"
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
         End With
+        ' Cleared only once a file is chosen, so a cancelled dialog keeps the open project.
+        Lista_riostras.Clear()
+        Form1.CB_Riostras_ID.Items.Clear()
+        Form3.CB_Riostras_ID.Items.Clear()
 
         Try
             Ruta_archivo = abrir.FileName
@@ -162,7 +164,8 @@ Module Guardar_Cargar
             Next
 
         Catch ex As Exception
-
+            ' A row with too few fields or a number that does not parse stops the load there.
+            MsgBox("No se pudo abrir el archivo: " & ex.Message, MsgBoxStyle.Critical, "Efe prima ce")
         End Try
 
     End Sub

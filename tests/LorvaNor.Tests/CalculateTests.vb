@@ -10,21 +10,24 @@ Public Class CalculateTests
     End Function
 
     <Fact>
-    Public Sub RequiredFieldsMustBeTypedButAlphaCAndKBpTMayBeBlank()
+    Public Sub EveryInputButTheIDMustBeANumberAndAlphaCMayBeBlank()
         UI.Run(
             Sub()
-                TypeBrace("BRB-1", fysc:="")
-                Dim message As String = Nothing
-                OnDialog(Sub(box) message = Dismiss(box))
-                Design.Button1.PerformClick()
-                Assert.Equal("Por favor digite los datos correctamente", message)
+                TypeBrace("BRB-1")
+                For Each wrong In {(Design.T_Fysc, ""), (Design.T_Fysc, "350 MPa"), (Design.T_alpha_c, "tres")}
+                    Dim typed = wrong.Item1.Text
+                    wrong.Item1.Text = wrong.Item2
+                    Dim message As String = Nothing
+                    OnDialog(Sub(box) message = Dismiss(box))
+                    Design.Button1.PerformClick()
+                    Assert.Equal("Por favor digite los datos correctamente", message)
+                    wrong.Item1.Text = typed
+                Next
                 Assert.Equal("", Design.T_Py.Text)
                 Assert.Empty(Lista_riostras)
                 Assert.False(Design.CB_Graphics.Enabled)
 
-                Design.T_Fysc.Text = "350"
                 Design.T_alpha_c.Text = ""
-                Design.T_KBp_T.Text = ""
                 Design.Button1.PerformClick()
                 Assert.Equal("700", Design.T_Py.Text)
                 Assert.Equal(0.0, Lista_riostras(0).alpha_c)
@@ -55,6 +58,8 @@ Public Class CalculateTests
                 Calculate("BRB-2")
                 Assert.Equal({"BRB-1", "BRB-2"}, Design.CB_Riostras_ID.Items.Cast(Of String))
                 Assert.Equal({400.0, 350.0}, Lista_riostras.Select(Function(b) b.Fysc))
+                ' The KBp-T box shows the last result, which the next Calculate does not take as input.
+                Assert.Equal(0.0, Lista_riostras(0).T_Kf_max)
             End Sub)
     End Sub
 

@@ -30,6 +30,24 @@ Public Class OutsideTests
     End Sub
 
     ''' <summary>
+    ''' With no brace chosen Print Report asks for one, and a cancelled save exports nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintReportAsksForABraceAndMayBeCancelled()
+        Dim message As String = Nothing
+        UI.Run(
+            Sub()
+                Calculate("BRB-1")
+                OnDialog(Sub(box) message = Dismiss(box))
+                Design.CB_PDF.PerformClick()
+                Design.CB_Riostras_ID.SelectedIndex = 0
+                OnDialog(AddressOf Cancel)
+                Design.CB_PDF.PerformClick()
+            End Sub)
+        Assert.Equal("Por favor seleccione una riostra en Brace ID", message)
+    End Sub
+
+    ''' <summary>
     ''' Puts a recorder named Chrome first on PATH, runs opening, and returns what Chrome was asked to
     ''' open.
     ''' </summary>

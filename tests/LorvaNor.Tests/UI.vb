@@ -93,6 +93,13 @@ Module UI
     End Sub
 
     ''' <summary>
+    ''' Cancels a file dialog.
+    ''' </summary>
+    Public Sub Cancel(dialog As Form)
+        CType(dialog.CancelButton, Button).PerformClick()
+    End Sub
+
+    ''' <summary>
     ''' The text of a message box, which then closes.
     ''' </summary>
     Public Function Dismiss(box As Form) As String
