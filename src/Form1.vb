@@ -65,7 +65,7 @@ Public Class Form1
                 T_Py.Text = FormatNumber(.Py / 1000, 0)
                 ' The angle is converted from radians to whole degrees, e.g. 0.6435 rad × 180 / π
                 ' = 36.87, shown as "37".
-                T_Theta.Text = FormatNumber(.Theta * 180 / 3.1415926535897931, 0)
+                T_Theta.Text = FormatNumber(.Theta * 180 / Math.PI, 0)
                 T_db.Text = FormatNumber(.Db_ep, 2)
                 T_Delta_ep.Text = FormatNumber(.Deltab_ep, 2)
                 T_Lwp.Text = FormatNumber(.Lwp, 0)
@@ -150,7 +150,7 @@ Public Class Form1
                 T_alpha_1.Text = FormatNumber(.alpha_1, 2)
                 T_alpha_2.Text = FormatNumber(.alpha_2, 2)
                 T_Py.Text = FormatNumber(.Py / 1000, 0)
-                T_Theta.Text = FormatNumber(.Theta * 180 / 3.1415926535897931, 0)
+                T_Theta.Text = FormatNumber(.Theta * 180 / Math.PI, 0)
                 T_db.Text = FormatNumber(.Db_ep, 2)
                 T_Delta_ep.Text = FormatNumber(.Deltab_ep, 2)
                 T_Lwp.Text = FormatNumber(.Lwp, 0)
@@ -170,7 +170,7 @@ Public Class Form1
                 T_Relacion_2.Text = FormatNumber(.Relacion2, 2)
                 T_Kf.Text = FormatNumber(.Kf, 2)
                 T_KBp_C.Text = FormatNumber(.Kp_c / 1000, 2)
-                ' This overwrites the T_Kf_max value written at 1863, so the box ends up showing
+                ' This overwrites the T_Kf_max value written above, so the box ends up showing
                 ' the computed Kp_T.
                 T_KBp_T.Text = FormatNumber(.Kp_T / 1000, 2)
                 Beta.Text = FormatNumber(.Beta * .Beta_omega, 3)
@@ -256,7 +256,7 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim aviso As New ToolTip()
         Dim tooltip_el As New List(Of String)
-        Dim kcal As Double = 240.0
+        Dim Fysc As Double = 240.0
         Dim Est As Double = 204000
         If Cb_Def_unit.Items.Count > 0 Then
             Cb_Def_unit.Items.Clear()
@@ -265,7 +265,7 @@ Public Class Form1
         Dim DEF_List As New List(Of String)
         ' First entry is 240 / 204000 = 0.0011765, shown as "0.00118"; Calculate and selection
         ' later replace it with the brace's own yield strain.
-        DEF_List.Add(FormatNumber(kcal / Est, 5))
+        DEF_List.Add(FormatNumber(Fysc / Est, 5))
         ' The loop adds at least 0.00300 and then 0.0005 steps in Single arithmetic, so whether
         ' 0.00750 itself is reached depends on the accumulated rounding.
         Dim def_conta As Single = 0.003F
