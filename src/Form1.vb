@@ -389,14 +389,11 @@ Public Class Form1
         Form2.Close()
     End Sub
 
-    ''' <summary>
-    ''' This handler is wired to the Graphics button.
-    ''' </summary>
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles CB_Graphics.Click
+    Private Sub CB_Graphics_Click(sender As Object, e As EventArgs) Handles CB_Graphics.Click
         Form3.Show()
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles CB_PDF.Click
+    Private Sub CB_PDF_Click(sender As Object, e As EventArgs) Handles CB_PDF.Click
         Dim found_list As Integer
         ' The report is of the brace chosen in Brace ID; with none chosen, found_list is -1.
         If Lista_riostras.Count <> 0 Then
@@ -422,7 +419,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button4_Click_2(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Open_PDF()
     End Sub
 End Class
