@@ -7,10 +7,10 @@ Imports System.IO
 ''' exports that sheet to PDF.
 ''' </summary>
 Module Crear_Excel
-    ' Creamos las variables globales xlapp, xkworkbook y xlcell
+    ' Creamos las variables globales xlapp, xlworkbook y xlworksheet
     Public xlapp As Microsoft.Office.Interop.Excel.Application                    ' Creamos un objeto para controlar la propia aplicacion de excel
     Public xlworkbook As Microsoft.Office.Interop.Excel.Workbook                 ' Creamos un objeto que nos permita controlar el libro trabajo
-    Dim xlcell As Microsoft.Office.Interop.Excel.Worksheet
+    Dim xlworksheet As Microsoft.Office.Interop.Excel.Worksheet
 
     Public Sub Recurso_Excel(ByVal Indice As Integer)
 
@@ -41,9 +41,9 @@ Module Crear_Excel
         xlapp.DisplayAlerts = False                                                          'Desactivamos las alertas en excel
         Try
             xlworkbook = xlapp.Workbooks.Open(Ruta_Excel)                                         'Abrimos el archivo de excel 
-            xlcell = xlworkbook.Worksheets("page 1")                                            '''''''Hoja de Excel
+            xlworksheet = xlworkbook.Worksheets("page 1")                                       '''''''Hoja de Excel
 
-            With xlcell
+            With xlworksheet
                 .Cells(3, 7).value = Date.Today
                 .Cells(4, 6).value = "Prepared by:" & Form1.TB_Responsable.Text
                 .Cells(5, 7).value = Project_name
@@ -79,7 +79,7 @@ Module Crear_Excel
             End With
 
             ' The export below passes IgnorePrintAreas = False, so only this range reaches the PDF.
-            xlcell.PageSetup.PrintArea = "$A$1:$G$33"
+            xlworksheet.PageSetup.PrintArea = "$A$1:$G$33"
             ' Saving writes this brace's values back into the template file itself.
             xlworkbook.Save()
 
@@ -95,7 +95,7 @@ Module Crear_Excel
 
                 ' After the quality come: include document properties, honour the print area, and open the
                 ' PDF once it is published.
-                xlcell.ExportAsFixedFormat(XlFixedFormatType.xlTypePDF, Ruta_SaveFile, _
+                xlworksheet.ExportAsFixedFormat(XlFixedFormatType.xlTypePDF, Ruta_SaveFile, _
                 XlFixedFormatQuality.xlQualityStandard, _
                 True, False, , , True)
             End If
@@ -109,7 +109,7 @@ Module Crear_Excel
             xlapp.Workbooks.Close()
             xlapp.Quit()                                                                        'Cerramos excel   
 
-            ReleaseObject(xlcell)
+            ReleaseObject(xlworksheet)
             ReleaseObject(xlworkbook)                                                           'Liberamos el proceso del libro
             ReleaseObject(xlapp)                                                                'Liberamos el proceso de excel
         End Try
