@@ -44,7 +44,6 @@ Module Datos_grafica
         For i = 0 To cant_datos Step 1                                                              'En este ciclo vamos a calcular la deformacion de la zona no instruida
             If i = 0 Then                                                                           '   para cada carga que se da en la zona instruida.
                 X_points.Add(-(Limit_compresion))
-                Dim _x As Double = Lista_riostras(Riostra_index).Def_unit * 1000
                 Datos.Add(-(Pk))
             Else
                 With Lista_riostras(Riostra_index)

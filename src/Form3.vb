@@ -26,12 +26,7 @@ Public Class Form3
 
         Dim riostra_temp As Riostra_BRB = Lista_riostras(ind_temp)
 
-        Dim ct1, ct2, db_elastico As Double
-
-        db_elastico = 2 * riostra_temp.Py * riostra_temp.LB / (riostra_temp.E * riostra_temp.Area_nucleo_Z3) *
-                        (riostra_temp.Gamma1 / riostra_temp.alpha_1 + (1 - 2 * riostra_temp.Gamma1 - riostra_temp.Gamma_p) /
-                        (2 * riostra_temp.alpha_2)) + riostra_temp.def_fluencia * riostra_temp.Lp
-
+        Dim ct1, ct2 As Double
 
         ' Only data points update the tooltip; other chart elements leave the last one shown.
         Select Case objHitTestResult.ChartElementType
@@ -63,9 +58,7 @@ Public Class Form3
         ' Cleared first so points from the previous brace do not remain.
         RCB_Chart.Series(0).Points.Clear()
 
-        Dim ind_temp = CB_Riostras_ID.Text
-
-        Cargar_datos(ind_temp)
+        Cargar_datos(CB_Riostras_ID.Text)
         RCB_Chart.Invalidate()
 
     End Sub
@@ -75,9 +68,7 @@ Public Class Form3
         CB_Riostras_ID.Items.Clear()
 
         For i = 0 To Lista_riostras.Count - 1
-            Dim temp_riostra As New Riostra_BRB
-            temp_riostra = Lista_riostras(i)
-            CB_Riostras_ID.Items.Add(temp_riostra.Id)
+            CB_Riostras_ID.Items.Add(Lista_riostras(i).Id)
         Next
 
         ' Throws if Lista_riostras is empty. A matching text selects the item, which loads the
